@@ -24,17 +24,17 @@ Public Class FrmMain
             ' Rejected input leaves the result labels showing earlier values.
             dblCalculatedValue = dblNumericValue * GBP_PER_USD
             ' N2 rounds to two decimals with current-culture group separators.
-            lblCalculatedBritishPounds.Text = (dblCalculatedValue).ToString("N2")
+            lblCalculatedBritishPounds.Text = dblCalculatedValue.ToString("N2")
 
             dblCalculatedValue = dblNumericValue * MXN_PER_USD
-            lblCalculatedMexicanPesos.Text = (dblCalculatedValue).ToString("N2")
+            lblCalculatedMexicanPesos.Text = dblCalculatedValue.ToString("N2")
 
             dblCalculatedValue = dblNumericValue * CAD_PER_USD
-            lblCalculatedCanadianDollars.Text = (dblCalculatedValue).ToString("N2")
+            lblCalculatedCanadianDollars.Text = dblCalculatedValue.ToString("N2")
 
             dblCalculatedValue = dblNumericValue * JPY_PER_USD
             ' 100 USD shows as 8,922.00 under en-US formatting.
-            lblCalculatedJapaneseYen.Text = (dblCalculatedValue).ToString("N2")
+            lblCalculatedJapaneseYen.Text = dblCalculatedValue.ToString("N2")
         End If
     End Sub
 End Class
